@@ -109,6 +109,8 @@ Public Class TitulosTests
         Dim titulos As New TITULOSFALTA3DataSet
         AddFullTitle(titulos.TITULOSFALTA3)
         Assert.Equal("Rayuela", ThroughXmlSerializer(titulos).TITULOSFALTA3(0).Titulo)
+        titulos.SchemaSerializationMode = SchemaSerializationMode.ExcludeSchema
+        Assert.Equal("Rayuela", ThroughXmlSerializer(titulos).TITULOSFALTA3(0).Titulo)
 
         Dim table As New TITULOSFALTA3DataSet.TITULOSFALTA3DataTable
         AddFullTitle(table)
@@ -146,8 +148,10 @@ Public Class TitulosTests
     Public Sub CloneAndCopyStayTypedAndRemovingTheTableClearsIt()
         Dim titulos As New TITULOSFALTA3DataSet
         AddFullTitle(titulos.TITULOSFALTA3)
+        titulos.SchemaSerializationMode = SchemaSerializationMode.ExcludeSchema
 
         Dim clon = Assert.IsType(Of TITULOSFALTA3DataSet)(titulos.Clone)
+        Assert.Equal(SchemaSerializationMode.ExcludeSchema, clon.SchemaSerializationMode)
         Assert.NotNull(clon.TITULOSFALTA3)
         Assert.Equal(0, clon.TITULOSFALTA3.Count)
         Assert.Equal("Rayuela", CType(titulos.Copy, TITULOSFALTA3DataSet).TITULOSFALTA3(0).Titulo)
